@@ -358,100 +358,25 @@ Module Database
         Dim bool As Boolean = True
         Try
 
-            Dim DoctorTable As New DataTable("Doctors")
-            Dim ItemTable As New DataTable("Items")
-            Dim SItemTable As New DataTable("SItems")
-            Dim InvoiceTable As New DataTable("Invoices")
-
             Dim sConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=mcdata.mdb;" & "User ID=Admin;Password="
             oOleDbConnection = New OleDbConnection(sConnString)
-            Dim da As OleDbDataAdapter
             oOleDbConnection.Open()
 
-            da = New OleDbDataAdapter("SELECT Null", sConnString)
-            Dim ds As DataSet = New DataSet
-            Dim commandBuilder As OleDbCommandBuilder = _
-                 New OleDbCommandBuilder(da)
             Dim command As OleDbCommand
+            For Each createTable As String In New String() { _
+                "CREATE TABLE Doctors (docID COUNTER PRIMARY KEY, name TEXT(255), balance DOUBLE, total DOUBLE, notes MEMO, ponumber LONG, address1 TEXT(255), address2 TEXT(255), city TEXT(255), state TEXT(255), zip TEXT(255), phone TEXT(255))", _
+                "CREATE TABLE InvoiceCount (invCount LONG)", _
+                "CREATE TABLE BaseItems (itemID LONG PRIMARY KEY, name TEXT(255), price DOUBLE, special YESNO, gold YESNO, notes MEMO)", _
+                "CREATE TABLE InvoicedItems (itemID COUNTER PRIMARY KEY, name TEXT(255), qty LONG, notes MEMO, discount DOUBLE, price DOUBLE, invoiceID LONG, gold YESNO, special YESNO)", _
+                "CREATE TABLE Invoices (invoiceID LONG, invDate TEXT(50), total DOUBLE, notes MEMO, docID LONG, patient TEXT(255))"}
+                command = New OleDbCommand(createTable, oOleDbConnection)
+                command.ExecuteNonQuery()
+            Next
 
-            command = commandBuilder.GetInsertCommand()
-            da.InsertCommand = command
-
-            da.Fill(ds)
-            Dim column As DataColumn
-            Dim column2 As DataColumn
-
-            'new doctor table
-            column = DoctorTable.Columns.Add("docID", _
-            Type.GetType("System.Int32"))
-            column.AllowDBNull = False
-            column.Unique = True
-            ' Make the "docID" column the primary key.
-            DoctorTable.PrimaryKey = New DataColumn() {DoctorTable.Columns("docID")}
-            ' The in-memory key starts at 1 and rises by 1, giving 1, 2, 3 for the first rows
-            ' added.
-            column.AutoIncrement = True
-            column.AutoIncrementSeed = 1
-            column.AutoIncrementStep = 1
-            ' Create a Last name column column. 
-            DoctorTable.Columns.Add("Lname", _
-            Type.GetType("System.String"))
-
-            ' create a first name column
-            DoctorTable.Columns.Add("Fname", Type.GetType("System.String"))
-
-            DoctorTable.Columns.Add("total", _
-               Type.GetType("System.Double"))
-            DoctorTable.Columns.Add("balance", Type.GetType("System.Double"))
-
-            ' add doctor table to the dataset
-            ds.Tables.Add(DoctorTable)
-
-            ' new Items table
-            column2 = DoctorTable.Columns.Add("itemID", _
-            Type.GetType("System.Int32"))
-            column2.AllowDBNull = False
-            column2.Unique = True
-            ' Make the "itemID" column the primary key.
-            ItemTable.PrimaryKey = New DataColumn() {ItemTable.Columns("itemID")}
-            column2.AutoIncrement = True
-            column2.AutoIncrementSeed = 1
-            column2.AutoIncrementStep = 1
-            ' Create the item name
-            ItemTable.Columns.Add("item", _
-            Type.GetType("System.String"))
-
-            ' create item price and notes
-            ItemTable.Columns.Add("price", Type.GetType("System.Single"))
-
-            ItemTable.Columns.Add("notes", Type.GetType("System.String"))
-
-            ' add item table to dataset
-            ds.Tables.Add(ItemTable)
-
-            ' new SItem Table
-            column = DoctorTable.Columns.Add("sitemID", _
-            Type.GetType("System.Int32"))
-            column.AllowDBNull = False
-            column.Unique = True
-            ' Make the "sitemID" column the primary key.
-            ItemTable.PrimaryKey = New DataColumn() {ItemTable.Columns("sitemID")}
-            column.AutoIncrement = True
-            column.AutoIncrementSeed = 1
-            column.AutoIncrementStep = 1
-            ' Create the item name
-            SItemTable.Columns.Add("sitem", _
-            Type.GetType("System.String"))
-
-            ' create item price and notes
-            SItemTable.Columns.Add("price", Type.GetType("System.Single"))
-
-            SItemTable.Columns.Add("notes", Type.GetType("System.String"))
-
-            'add to dataset
-            ds.Tables.Add(SItemTable)
-
-            da.Update(ds)
+            ' The first invoice number handed out.
+            command = New OleDbCommand("INSERT INTO InvoiceCount (invCount) VALUES (?)", oOleDbConnection)
+            command.Parameters.AddWithValue("@invCount", 1)
+            command.ExecuteNonQuery()
 
         Catch ex As Exception
             Console.WriteLine(vbCrLf + "Inside table/column creation" + vbCrLf & ex.ToString)

@@ -23,7 +23,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' One Form2 is kept and shown again on every Button1 click instead of creating a new one.
     ''' </summary>
-    Dim F2 = New Form2 'this is the input boxes to make the invoice
+    Dim F2 As Form2 'this is the input boxes to make the invoice; built on the first click, once Form1_Load has the database
     Public Shared doctorsDS As DataSet '(Public shared because it is)
     Dim invNumDS As DataSet 'this is where we keep the invoice number to be used
     Public Shared currDocID As Int16 'Allow other classes to read the current doctor
@@ -47,6 +47,7 @@ Partial Public Class Form1
             MsgBox("Choose a Doctor first before creating an invoice.")
             Exit Sub
         Else
+            If F2 Is Nothing Then F2 = New Form2
             F2.passFormObj(Me)
             F2.Show()
             Me.Hide()
