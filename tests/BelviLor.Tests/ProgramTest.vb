@@ -1,0 +1,89 @@
+''' <summary>
+''' Each test runs in a new empty working folder, where the program opens mcdata.mdb, and has its
+''' message boxes answered by a timer, which ticks inside the box's own modal loop.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "belvilor-" & Path.GetRandomFileName())
+    Private ReadOnly previousFolder As String = Environment.CurrentDirectory
+    Private WithEvents answerer As New Timer With {.Interval = 50}
+    ''' <summary>The texts of the message boxes answered so far.</summary>
+    Protected ReadOnly Messages As New List(Of String)
+    ''' <summary>The button the next message boxes are answered with.</summary>
+    Protected Answer As String = "OK"
+
+    Protected Sub New()
+        Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+        answerer.Start()
+    End Sub
+
+    Private Sub answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles answerer.Tick
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If box.GetType().Name = "MessageBoxForm" AndAlso box.DialogResult = DialogResult.None Then
+                Messages.Add(CStr(Field(box, "msgbox_text")))
+                CType(Field(box, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = Answer).PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Field(ByVal box As Form, ByVal name As String) As Object
+        Return box.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    End Function
+
+    ''' <summary>Lets the forms handle what is queued for them.</summary>
+    Protected Shared Sub Pump()
+        For i As Integer = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    ''' <summary>Creates mcdata.mdb as the program's first start does, then runs the given SQL on it.</summary>
+    Protected Shared Sub NewDatabase(ByVal ParamArray statements() As String)
+        Assert.True(Database.CreateAccessDatabase("mcdata.mdb") And Database.initializeNewDatabase())
+        For Each statement As String In statements
+            Execute(statement)
+        Next
+    End Sub
+
+    Protected Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using connection As New SqliteConnection("Data Source=mcdata.mdb"), command As New SqliteCommand(sql, connection)
+            connection.Open()
+            For Each value As Object In values
+                command.Parameters.AddWithValue(Nothing, value)
+            Next
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Protected Shared Function Query(ByVal sql As String) As DataTable
+        Using adapter As New SqliteDataAdapter(sql, "Data Source=mcdata.mdb")
+            Dim table As New DataTable()
+            adapter.Fill(table)
+            Return table
+        End Using
+    End Function
+
+    ''' <summary>Starts the main window as Form1's Sub Main does and waits until it has loaded.</summary>
+    Protected Function StartProgram() As Form1
+        Dim main As New Form1
+        main.Show()
+        Pump()
+        Return main
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answerer.Dispose()
+        ' Disposing the invoice control window opens a fresh main window, so this goes round
+        ' until no window is left.
+        For round As Integer = 1 To 5
+            For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                open.Dispose()
+            Next
+        Next
+        Environment.CurrentDirectory = previousFolder
+        Directory.Delete(folder, True)
+    End Sub
+End Class
