@@ -1,4 +1,5 @@
 Public Class CompletionComboTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub TypingCompletesToTheFirstMatchButNotAfterBackspace()
@@ -7,13 +8,12 @@ Public Class CompletionComboTests
             form.Controls.Add(combo)
             form.Show()
 
-            combo.Text = "Cr"
+            Type(combo, "Cr")
             Assert.Equal("Crown", combo.Text)
             Assert.Equal("own", combo.SelectedText)
 
-            ' The key goes through the control's own OnKeyDown, as a pressed Backspace does.
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {New KeyEventArgs(Keys.Back)})
-            combo.Text = "C"
+            ' Backspace takes away the completed tail, then the "r": neither completes.
+            Type(combo, "Cr\b\b")
             Assert.Equal("C", combo.Text)
         End Using
     End Sub

@@ -29,7 +29,7 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Private Shared Function Field(ByVal box As Form, ByVal name As String) As Object
-        Return box.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+        Return box.GetType().GetField(name, NonPublic).GetValue(box)
     End Function
 
     ''' <summary>Lets the forms handle what is queued for them.</summary>
@@ -39,6 +39,29 @@ Public MustInherit Class ProgramTest
             Threading.Thread.Sleep(10)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Types into a combo's edit box as the keyboard does under Mono: each key goes down on the combo,
+    ''' is pressed in the edit box, which drops the combo's selected index, and replaces the text selected.
+    ''' "\b" stands for Backspace.
+    ''' </summary>
+    Protected Shared Sub Type(ByVal combo As ComboBox, ByVal keys As String)
+        Dim box As TextBox = CType(GetType(ComboBox).GetField("textbox_ctrl", NonPublic).GetValue(combo), TextBox)
+        box.SelectAll()
+        For Each key As Char In keys.Replace("\b", ChrW(8))
+            GetType(Control).GetMethod("OnKeyDown", NonPublic).Invoke(combo, {New KeyEventArgs(If(key = ChrW(8), Windows.Forms.Keys.Back, CType(AscW(Char.ToUpper(key)), Windows.Forms.Keys)))})
+            GetType(Control).GetMethod("OnKeyPress", NonPublic).Invoke(box, {New KeyPressEventArgs(key)})
+            If key <> ChrW(8) Then
+                box.SelectedText = key
+            ElseIf box.SelectionLength > 0 Then
+                box.SelectedText = ""
+            Else
+                box.Text = box.Text.Remove(box.Text.Length - 1)
+            End If
+        Next
+    End Sub
+
+    Private Const NonPublic As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     ''' <summary>Creates mcdata.mdb as the program's first start does, then runs the given SQL on it.</summary>
     Protected Shared Sub NewDatabase(ByVal ParamArray statements() As String)
