@@ -62,6 +62,7 @@ Module Database
                 myRow("city") = doc.city
                 myRow("state") = doc.state
                 myRow("zip") = doc.zip
+                myRow("phone") = doc.phone
                 ds.Tables("Doctors").Rows.Add(myRow)
             Else 'update row
                 ' If no doctor has this docID, Rows(0) throws and the method reports False through
@@ -77,6 +78,7 @@ Module Database
                     ds.Tables("Doctors").Rows(0)("city") = doc.city
                     ds.Tables("Doctors").Rows(0)("state") = doc.state
                     ds.Tables("Doctors").Rows(0)("zip") = doc.zip
+                    ds.Tables("Doctors").Rows(0)("phone") = doc.phone
                 Else
                     MsgBox("uhoh")
                     Console.WriteLine("Doctor doesn't exist, cant update.")

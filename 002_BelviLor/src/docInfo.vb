@@ -68,6 +68,8 @@ Partial Public Class docInfo
 		currMode = False
 		'Change the mode back to add doctor mode if they changed modes
         btnMode_Click(Nothing, Nothing)
+		' Closing first ends the modal loop and gives the owner back its input; disposing alone leaves it disabled under Mono.
+		Me.Close()
 		Me.Dispose()
 	End Sub
 
@@ -252,7 +254,7 @@ Partial Public Class docInfo
             ' The blank entry clears every field instead of loading a row.
             If cboDoctors.Text <> vbNullString Then
                 If cboDoctors.Text.StartsWith(",") Then
-                    txtCompany.Text = CStr(Form1.doctorsDS.Tables(0).Rows(cboDoctors.SelectedIndex)("name"))
+                    txtCompany.Text = CStr(Form1.doctorsDS.Tables(0).Rows(cboDoctors.SelectedIndex)("name")).Substring(1)
                     txtLast.Text = ""
                     txtFirst.Text = ""
                 Else

@@ -97,6 +97,31 @@ Public MustInherit Class ProgramTest
         Return main
     End Function
 
+    ''' <summary>
+    ''' Clicks a button that opens a modal dialog and, once the dialog shows, runs the steps on it from
+    ''' inside its modal loop. A failing step closes the dialog and fails the test when the click returns.
+    ''' </summary>
+    Protected Shared Sub WithDialog(Of T As Form)(ByVal opener As Button, ByVal steps As Action(Of T))
+        Dim failure As Exception = Nothing
+        Dim waiter As New Timer With {.Interval = 50}
+        AddHandler waiter.Tick,
+            Sub()
+                Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                If dialog Is Nothing OrElse Not dialog.Visible Then Return
+                waiter.Stop()
+                Try
+                    steps(dialog)
+                Catch ex As Exception
+                    failure = ex
+                End Try
+                If dialog.Visible Then dialog.Close()
+            End Sub
+        waiter.Start()
+        opener.PerformClick()
+        waiter.Dispose()
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         answerer.Dispose()
         ' Disposing the invoice control window opens a fresh main window, so this goes round
