@@ -38,6 +38,13 @@ namespace CompletionCombo
 			}
 			
 			base.OnTextChanged(e);
+			// An emptied box selects nothing. Under Mono, typing drops the selected index without
+			// change events, so the change to no selection is reported here.
+			if (base.Text.Length == 0 && base.SelectedIndex < 0)
+			{
+				base.OnSelectedIndexChanged(e);
+				base.OnSelectedValueChanged(e);
+			}
 		}
 	}
 }

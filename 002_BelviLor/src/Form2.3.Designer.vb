@@ -1664,7 +1664,7 @@ Partial Class Form2
         Me.Label62.Font = New System.Drawing.Font("Microsoft Sans Serif", 22.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label62.Location = New System.Drawing.Point(560, 32)
         Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(104, 32)
+        Me.Label62.Size = New System.Drawing.Size(104, 36)
         Me.Label62.TabIndex = 92
         Me.Label62.Text = "Total $:"
         '
@@ -1674,7 +1674,7 @@ Partial Class Form2
         Me.lblTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 22.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTotal.Location = New System.Drawing.Point(664, 32)
         Me.lblTotal.Name = "lblTotal"
-        Me.lblTotal.Size = New System.Drawing.Size(144, 32)
+        Me.lblTotal.Size = New System.Drawing.Size(144, 36)
         Me.lblTotal.TabIndex = 93
         Me.lblTotal.Text = "0.00"
         '

@@ -54,6 +54,8 @@ Public Class Form3
 
                 If answer = MsgBoxResult.Yes Then
                     Me.SendToBack()
+                    ' Mono does not lower a top-level window, so the control form is raised above this one.
+                    F2.BringToFront()
                 End If
 
                 Return True 'means we have handled this alt + F4 event

@@ -12,6 +12,8 @@ Public MustInherit Class ProgramTest
     Protected ReadOnly Messages As New List(Of String)
     ''' <summary>The button the next message boxes are answered with.</summary>
     Protected Answer As String = "OK"
+    ''' <summary>Runs while a message box shows, before it is answered.</summary>
+    Protected WhileMessageShows As Action = Sub() Return
 
     Protected Sub New()
         Directory.CreateDirectory(folder)
@@ -23,6 +25,7 @@ Public MustInherit Class ProgramTest
         For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If box.GetType().Name = "MessageBoxForm" AndAlso box.DialogResult = DialogResult.None Then
                 Messages.Add(CStr(Field(box, "msgbox_text")))
+                WhileMessageShows()
                 CType(Field(box, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = Answer).PerformClick()
             End If
         Next
@@ -62,6 +65,14 @@ Public MustInherit Class ProgramTest
     End Sub
 
     Private Const NonPublic As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
+    ''' <summary>Whether the screen is white at a point: the invoice view is, the other windows are not.</summary>
+    Protected Shared Function WhiteOnScreen(ByVal point As Drawing.Point) As Boolean
+        Using shot As New Drawing.Bitmap(1, 1), g As Drawing.Graphics = Drawing.Graphics.FromImage(shot)
+            g.CopyFromScreen(point, Drawing.Point.Empty, shot.Size)
+            Return shot.GetPixel(0, 0).ToArgb() = Drawing.Color.White.ToArgb()
+        End Using
+    End Function
 
     ''' <summary>Creates mcdata.mdb as the program's first start does, then runs the given SQL on it.</summary>
     Protected Shared Sub NewDatabase(ByVal ParamArray statements() As String)
