@@ -321,6 +321,9 @@ Public Class Form3
         e.Graphics.PixelOffsetMode = Drawing2D.PixelOffsetMode.HighQuality
 
         Dim _areaCurrentPage As RectangleF = e.Graphics.VisibleClipBounds
+        ' Mono reports an empty clip for a printer (and page bounds not turned for landscape), so
+        ' the margin bounds stand in for it there.
+        If _areaCurrentPage.IsEmpty Then _areaCurrentPage = e.MarginBounds
         ' Scales by width only so the image keeps its aspect, e.g. clip width 850 and image 1200 x
         ' 927 give scale 0.708 and 850 x 657.
         Dim _scaleReduceImgToFit As Double = CType(_areaCurrentPage.Width, Double) / Form2.imgToPrint.Width

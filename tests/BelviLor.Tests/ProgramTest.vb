@@ -27,9 +27,17 @@ Public MustInherit Class ProgramTest
                 Messages.Add(CStr(Field(box, "msgbox_text")))
                 WhileMessageShows()
                 CType(Field(box, "buttons"), Button()).First(Function(b) b IsNot Nothing AndAlso b.Text.Replace("&", "") = Answer).PerformClick()
+            ElseIf box.GetType().Name = "DialogForm" AndAlso box.Visible AndAlso box.DialogResult = DialogResult.None Then
+                ' A common dialog, such as the print dialog: recorded by its title.
+                Messages.Add(box.Text)
+                Buttons(box).First(Function(b) b.Text.Replace("&", "") = Answer).PerformClick()
             End If
         Next
     End Sub
+
+    Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
+        Return parent.Controls.OfType(Of Button)().Concat(parent.Controls.Cast(Of Control)().SelectMany(Function(c) Buttons(c)))
+    End Function
 
     Private Shared Function Field(ByVal box As Form, ByVal name As String) As Object
         Return box.GetType().GetField(name, NonPublic).GetValue(box)
