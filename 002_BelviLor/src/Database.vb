@@ -180,7 +180,7 @@ Module Database
         ' determine if its item/sitem
         Dim tableName As String
         Console.Write("writing item to database (type: ")
-        If (i.invoiceID <> -1) Then tableName = "BaseItems" Else _
+        If (i.invoiceID = -1) Then tableName = "BaseItems" Else _
             tableName = "InvoicedItems"
 
         Console.Write(tableName + ")...")

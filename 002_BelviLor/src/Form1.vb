@@ -208,9 +208,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cboDoctors_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboDoctors.Validating
-        ' FindString matches a prefix, so partial text that starts a doctor's name passes; an
-        ' empty box is allowed.
-        If sender.FindString(sender.Text) < 0 And Not sender.Text = Nothing Then
+        ' Only a whole doctor's name from the list passes; an empty box is allowed.
+        If sender.FindStringExact(sender.Text) < 0 And Not sender.Text = Nothing Then
             ErrorProvider1.SetError(sender, "Select a doctor from the list.")
             e.Cancel = True
             sender.SelectAll()

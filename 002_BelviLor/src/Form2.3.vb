@@ -181,13 +181,15 @@ Partial Public Class Form2
                 category = 3
             End If
             ' The same lookup feeds both the shown price text and the stored unit price.
-            qtybox.Text = setPriceInTxtBox(sender.SelectedIndex, category) & ".00"       'send the category and selected index in OG list to property format and set price for combo selection
+            qtybox.Text = Format(setPriceInTxtBox(sender.SelectedIndex, category), "0.00")       'send the category and selected index in OG list to property format and set price for combo selection
             prices(itemNum - 1) = setPriceInTxtBox(sender.SelectedIndex, category)
             itemList(itemNum - 1).price = prices(itemNum - 1)       'puts back into structure
+            If itemNum > 13 And itemNum < arraySize Then baseGoldPrice(itemNum - 14) = itemList(itemNum - 1).price
         End If
         ' Setting Value to 1 raises qty_ValueChanged, which stores the quantity and recomputes
-        ' prices. The Else branch runs that handler directly and exits. So the total refresh and
-        ' gold base price below run only on the path where the quantity was just set to 1.
+        ' prices. The Else branch runs that handler directly and exits. So the total refresh below
+        ' runs only on the path where the quantity was just set to 1; a changed item's gold base
+        ' price is set above.
         If CType(txtBox, NumericUpDown).Value = 0 And (Not sender.Text = Nothing) Then      'set qty to 1 if unset
             CType(txtBox, NumericUpDown).Value = 1
             itemList(itemNum - 1).quantity = 1   'set structure qty to 1
@@ -207,6 +209,9 @@ Partial Public Class Form2
     Private Sub addtlChargesText_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles addtlChargesText.LostFocus 'if addtl charges field is emptied out, clear the addtl charges price too
         If addtlChargesText.Text = Nothing Then
             price19.Text = Nothing      'set textbox to empty
+            prices(arraySize - 1) = 0
+            itemList(arraySize - 1).price = 0
+            updateTotal()
         End If
         ' The last itemList slot is reserved for additional charges. Its description comes from
         ' this text box and its price from price19.
@@ -236,8 +241,8 @@ Partial Public Class Form2
                     decimalCheck = True
                 End If
                 ' Like "#" matches one digit, so only digits and the period pass. Signs, commas
-                ' and spaces are rejected.
-                If Not (chars(i).ToString Like "#" Or chars(i).ToString Like ".") Then  'checks if the string is a number or decimal point, otherwise if not number or decimal:
+                ' and spaces are rejected, and so is a period on its own.
+                If Not (chars(i).ToString Like "#" Or chars(i).ToString Like ".") Or sender.Text = "." Then  'checks if the string is a number or decimal point, otherwise if not number or decimal:
                     debug.Text = "bad input in price box"
                     e.Cancel = True                     'cancels event thereby keeping cursor in field for corrections
                     sender.SelectAll()                  'makes all text on line selected
@@ -312,8 +317,7 @@ Partial Public Class Form2
         Dim decimalCheck As Boolean = False
         Dim i As Integer        'variable to count how many characters are in the string
         Dim itemNum As Short = 0
-        ' Empty text leaves the earlier discount for this line in place rather than resetting it
-        ' to 0.
+        ' Empty text resets the discount for this line to 0.
         If Not (sender.Text = "") Then           'doesn't check if textbox is empty
             For i = 0 To chars.GetUpperBound(0)    'checks for every letter in the string
                 If chars(i).ToString Like "." Then  'if char has passed the proper checks at this point, then check for more than one decimal in the text box
@@ -328,7 +332,7 @@ Partial Public Class Form2
                 End If
 
 
-                If Not (chars(i).ToString Like "#" Or chars(i).ToString Like ".") Then
+                If Not (chars(i).ToString Like "#" Or chars(i).ToString Like ".") Or sender.Text = "." Then
                     debug.Text = "bad input in price box"
                     e.Cancel = True
                     sender.SelectAll()
@@ -342,6 +346,9 @@ Partial Public Class Form2
             debug.Text = "trying (for discount): " & CType(itemNum, Short)
             ' The discount is one amount per line, subtracted once in updateTotal.
             itemList(itemNum - 1).discount = Single.Parse(sender.Text)
+            updateTotal()
+        Else
+            itemList(stripLastTwoDigits(sender.Name) - 1).discount = 0
             updateTotal()
         End If
         frmInvoice.Refresh()

@@ -61,20 +61,22 @@ Partial Public Class Form2
             ' Captures the plain description only while it has no weight suffix, so repeated edits
             ' replace the suffix instead of stacking it.
             If itemList(itemNumber - 1).item.IndexOf("CR. DWT") < 0 Then
-                baseItemName = itemList(itemNumber - 1).item
+                baseItemName(itemNumber - 14) = itemList(itemNumber - 1).item
             End If
 
 
             ' Produces a description such as "Crown - CR. DWT 3.12", with pennyweights before the
             ' point and grains after it.
-            itemList(itemNumber - 1).item = (baseItemName & " - CR. DWT " & sender.Text & "." & Me.GetNextControl(sender, True).Text)
+            itemList(itemNumber - 1).item = (baseItemName(itemNumber - 14) & " - CR. DWT " & sender.Text & "." & Me.GetNextControl(sender, True).Text)
             updateTotal()
             frmInvoice.Refresh()
         Else
-            ' Clearing the box strips the weight suffix and shows 0 again.
-            If itemList(itemNumber - 1).item <> Nothing Then
-                itemList(itemNumber - 1).item = baseItemName
+            ' Clearing the weight of a weighed row counts as 0: the suffix is stripped, the box
+            ' shows 0, and the row is priced and described again from it.
+            If InStr(itemList(itemNumber - 1).item, "CR. DWT") > 0 Then
+                itemList(itemNumber - 1).item = baseItemName(itemNumber - 14)
                 sender.Text = 0
+                dwt_Validating(sender, e)
 
             End If
 
@@ -178,20 +180,21 @@ Partial Public Class Form2
             itemList(itemNumber - 1).quantity
             Me.GetNextControl(totalF, False).Text = itemList(itemNumber - 1).price
             If itemList(itemNumber - 1).item.IndexOf("CR. DWT") < 0 Then
-                baseItemName = itemList(itemNumber - 1).item
+                baseItemName(itemNumber - 14) = itemList(itemNumber - 1).item
             End If
 
 
-            itemList(itemNumber - 1).item = (baseItemName & " - CR. DWT " & Me.GetNextControl(sender, False).Text & "." & sender.Text)
+            itemList(itemNumber - 1).item = (baseItemName(itemNumber - 14) & " - CR. DWT " & Me.GetNextControl(sender, False).Text & "." & sender.Text)
             updateTotal()
             frmInvoice.Refresh()
 
         Else
-            If itemList(itemNumber - 1).item = Nothing Then
+            If InStr(itemList(itemNumber - 1).item, "CR. DWT") = 0 Then
 
             Else
-                itemList(itemNumber - 1).item = baseItemName
+                itemList(itemNumber - 1).item = baseItemName(itemNumber - 14)
                 sender.Text = 0
+                grain_Validating(sender, e)
 
             End If
 

@@ -150,7 +150,10 @@ Partial Public Class Form2 : Inherits System.Windows.Forms.Form
     ''' </summary>
     Public Shared imgToPrint As Image
     Dim _mainForm As Form1
-    Private baseItemName As String
+    ''' <summary>
+    ''' The plain description of each gold row (rows 14 to 18 in slots 0 to 4), without its weight.
+    ''' </summary>
+    Private baseItemName(goldSize - 1) As String
     ''' <summary>
     ''' These row counters start at zero for each new form. Short holds at most 32767.
     ''' </summary>

@@ -372,7 +372,7 @@ Public Class Form3
 
             If index >= 0 Then
                 itm = lineItems(i).name.Remove(index, lineItems(i).name.Length - index)
-                MsgBox("len: " & lineItems(i).name.Length & vbNewLine & _
+                Console.WriteLine("len: " & lineItems(i).name.Length & vbNewLine & _
                       "index: " & index & vbNewLine & _
                       "sql: " & "'" & itm & "'")
             Else

@@ -53,7 +53,7 @@ Partial Public Class docInfo
 		Dim letter() As Char = txtBalance.Text.ToCharArray
 		Dim i As Integer
 		For i = 0 To letter.Length - 1
-			If Not (letter(i) Like "#" Or letter(i) Like ".") Then
+			If Not (letter(i) Like "#" Or letter(i) Like ".") Or Not IsNumeric(txtBalance.Text) Then
 				e.Cancel = True
 				ErrorProvider1.SetError(sender, "Can only put numbers or decimal points here")
 				txtBalance.SelectAll()
@@ -104,7 +104,10 @@ Partial Public Class docInfo
         End If
         DOCToAdd.notes = rtbNotes.Text
         If txtPONumber.Text <> "" Then
-            DOCToAdd.ponumber = Integer.Parse(txtPONumber.Text)
+            If Not Integer.TryParse(txtPONumber.Text, DOCToAdd.ponumber) Then
+                MsgBox("P.O. Number can only be a whole number", MsgBoxStyle.Information)
+                Exit Sub
+            End If
         Else
             DOCToAdd.ponumber = 0
         End If
@@ -143,6 +146,10 @@ Partial Public Class docInfo
             blankRow("name") = vbNullString
             Form1.doctorsDS.Tables(0).Rows.Add(blankRow)
         Else
+            If cboDoctors.SelectedIndex < 0 Then
+                MsgBox("Choose the doctor to update from the list", MsgBoxStyle.Information)
+                Exit Sub
+            End If
             DOCToAdd.docID = CInt(Form1.doctorsDS.Tables(0).Rows(cboDoctors.SelectedIndex)("docID"))
             saved = Database.writeToDatabase(DOCToAdd, False)
         End If

@@ -43,10 +43,7 @@ Public Module structs
 	Public Structure itemData
 		Dim quantity As Integer
 		Dim price As Single
-		''' <summary>
-		''' Integer here but Single in Item, so a fractional discount converted into it is rounded.
-		''' </summary>
-		Dim discount As Integer
+		Dim discount As Single
 		Dim item As String
 	End Structure
 

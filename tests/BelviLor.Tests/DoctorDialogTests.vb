@@ -61,21 +61,29 @@ Public Class DoctorDialogTests
     End Sub
 
     <Fact>
-    Public Sub BadBalanceAndMissingLastNameAreRefusedAndGoBackLeavesTheMainWindowUsable()
+    Public Sub BadBalanceBadPONumberAndMissingLastNameAreRefusedAndGoBackLeavesTheMainWindowUsable()
         Dim main As Form1 = StartProgram()
 
         WithDialog(Of docInfo)(main.Button3,
             Sub(dialog)
-                dialog.ActiveControl = dialog.txtBalance
-                dialog.txtBalance.Text = "12x"
-                dialog.ActiveControl = dialog.txtPONumber
-                Assert.Same(dialog.txtBalance, dialog.ActiveControl)
-                Assert.Equal("Can only put numbers or decimal points here", dialog.ErrorProvider1.GetError(dialog.txtBalance))
+                For Each wrong As String In {"12x", "1.2.3", "."}
+                    dialog.ActiveControl = dialog.txtBalance
+                    dialog.txtBalance.Text = wrong
+                    dialog.ActiveControl = dialog.txtPONumber
+                    Assert.Same(dialog.txtBalance, dialog.ActiveControl)
+                    Assert.Equal("Can only put numbers or decimal points here", dialog.ErrorProvider1.GetError(dialog.txtBalance))
+                Next
                 dialog.txtBalance.Text = ""
 
                 dialog.txtFirst.Text = "Mary"
                 dialog.btnAdd.PerformClick()
                 Assert.Equal("First or Last name cannot be empty", Messages.Single())
+                Assert.True(dialog.Visible)
+
+                dialog.txtLast.Text = "Jones"
+                dialog.txtPONumber.Text = "12a"
+                dialog.btnAdd.PerformClick()
+                Assert.Equal("P.O. Number can only be a whole number", Messages.Last())
                 Assert.True(dialog.Visible)
 
                 dialog.btnCancel.PerformClick()
@@ -97,6 +105,13 @@ Public Class DoctorDialogTests
         WithDialog(Of docInfo)(main.Button3,
             Sub(dialog)
                 dialog.btnMode.PerformClick()
+                Type(dialog.cboDoctors, "Zz")
+                dialog.txtLast.Text = "Brown"
+                dialog.txtFirst.Text = "Ann"
+                dialog.btnAdd.PerformClick()
+                Assert.Equal("Choose the doctor to update from the list", Messages.Single())
+                Assert.True(dialog.Visible)
+
                 dialog.cboDoctors.SelectedIndex = 1
                 Assert.Equal({"Jones", "Mary", "", "12.5", "77", "night calls", "1 Main St", "Suite 2", "Madison", "WI", "53703", "555-1234"},
                              {dialog.txtLast, dialog.txtFirst, dialog.txtCompany, dialog.txtBalance, dialog.txtPONumber, dialog.rtbNotes, dialog.txtAddress1,

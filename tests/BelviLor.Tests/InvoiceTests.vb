@@ -13,7 +13,7 @@ Public MustInherit Class OpenInvoiceTest
         NewDatabase()
         Execute("INSERT INTO Doctors (name, balance, ponumber) VALUES (?, ?, ?)", "Smith,John", 0, 55)
         Execute("INSERT INTO BaseItems (itemID, name, price, special, gold, notes) VALUES (1, 'Crown', 50, 0, 0, ?), (2, 'Bridge', 80, 0, 0, NULL), " &
-                "(3, 'Night Guard', 40, 1, 0, NULL), (4, 'Gold Crown', 30, 0, 1, ?)", "porcelain", "yellow gold")
+                "(3, 'Night Guard', 42.5, 1, 0, NULL), (4, 'Gold Crown', 30, 0, 1, ?), (5, 'Gold Inlay', 20, 0, 1, NULL)", "porcelain", "yellow gold")
         main = StartProgram()
         main.ActiveControl = main.cboDoctors
         Type(main.cboDoctors, "Sm")
@@ -61,7 +61,7 @@ Public Class InvoiceTests
     Public Sub ChosenItemsFillTheirRowsAndTheTotalAndTheViewFollows()
         Assert.Equal({"", "Crown", "Bridge"}, Names(items.item08))
         Assert.Equal({"", "Night Guard"}, Names(items.item09))
-        Assert.Equal({"", "Gold Crown"}, Names(items.item18))
+        Assert.Equal({"", "Gold Crown", "Gold Inlay"}, Names(items.item18))
 
         Choose(items.item01, "Cr")
         Assert.Equal("Crown", items.item01.Text)
@@ -79,6 +79,10 @@ Public Class InvoiceTests
         Choose(items.item02, "\b")
         Assert.Equal({"", "", 0D}, {items.price02.Text, items.discount02.Text, items.QuantityInput02.Value})
         Assert.Equal("50.00", items.lblTotal.Text)
+
+        Choose(items.item09, "Ni")
+        Assert.Equal("42.50", items.price09.Text)
+        Assert.Equal("92.50", items.lblTotal.Text)
     End Sub
 
     <Fact>
@@ -86,17 +90,22 @@ Public Class InvoiceTests
         Choose(items.item01, "Cr")
         Assert.True(Enter(items.price01, "45.5"))
         Assert.Equal(45.5F, Form2.prices(0))
-        Assert.True(Enter(items.discount01, "5"))
-        Assert.Equal("40.50", items.lblTotal.Text)
-        Assert.Equal(5, Form2.itemList(0).discount)
+        Assert.True(Enter(items.discount01, "2.5"))
+        Assert.Equal("43.00", items.lblTotal.Text)
+        Assert.True(Enter(items.discount01, ""))
+        Assert.Equal("45.50", items.lblTotal.Text)
 
         Assert.False(Enter(items.price01, "4.5.1"))
         Assert.Equal("More than one period", items.ErrorProvider1.GetError(items.price01))
-        Assert.False(Enter(items.price01, "4a"))
-        Assert.Equal("Enter a valid price", items.ErrorProvider1.GetError(items.price01))
+        For Each wrong As String In {"4a", "."}
+            Assert.False(Enter(items.price01, wrong))
+            Assert.Equal("Enter a valid price", items.ErrorProvider1.GetError(items.price01))
+        Next
         items.price01.Text = "45.5"
-        Assert.False(Enter(items.discount01, "4a"))
-        Assert.Same(items.discount01, items.ActiveControl)
+        For Each wrong As String In {"4a", "."}
+            Assert.False(Enter(items.discount01, wrong))
+            Assert.Same(items.discount01, items.ActiveControl)
+        Next
     End Sub
 
     <Fact>
@@ -119,6 +128,9 @@ Public Class InvoiceTests
         Assert.Equal("Rush fee", view.rtbLeft.Text)
         Assert.Equal("Rush fee", view.rtbRight.Text)
         Assert.Equal(15.0F, Form2.itemList(18).price)
+
+        Assert.True(Enter(items.addtlChargesText, ""))
+        Assert.Equal({"", "50.00"}, {items.price19.Text, items.lblTotal.Text})
     End Sub
 
     <Fact>
@@ -136,6 +148,25 @@ Public Class InvoiceTests
         Assert.True(Enter(items.MeasureBox15, "2"))
         Assert.Equal("Enter a price for 1 pennyweight BEFORE setting pennyweight amount.", Messages.Single())
         Assert.Equal("", items.MeasureBox15.Text)
+
+        ' Each row keeps its own item and price through weighing, passing an empty weight box and
+        ' re-weighing; typing "Gold I" passes "Gold Crown" on the way.
+        Choose(items.item15, "Gold I")
+        Assert.True(Enter(items.MeasureBox15, ""))
+        Assert.Equal("Gold Inlay", Form2.itemList(14).item)
+        Assert.True(Enter(items.MeasureBox15, "2"))
+        Assert.Equal({"Gold Inlay - CR. DWT 2.0", "40"}, {Form2.itemList(14).item, items.price15.Text})
+        Assert.True(Enter(items.MeasureBox14, "4"))
+        Assert.True(Enter(items.grain14, "6"))
+        Assert.Equal("Gold Crown - CR. DWT 4.6", Form2.itemList(13).item)
+
+        ' An emptied weight box counts as 0 in the price, the line and the total.
+        Assert.True(Enter(items.MeasureBox14, ""))
+        Assert.Equal({"Gold Crown - CR. DWT 0.6", "7.5", "0"}, {Form2.itemList(13).item, items.price14.Text, items.MeasureBox14.Text})
+        Assert.Equal("337.50", items.lblTotal.Text)
+        Assert.True(Enter(items.MeasureBox14, "4"))
+        Assert.True(Enter(items.grain14, ""))
+        Assert.Equal({"Gold Crown - CR. DWT 4.0", "120"}, {Form2.itemList(13).item, items.price14.Text})
     End Sub
 
     <Fact>
