@@ -6,7 +6,7 @@ set -e
 cd "$(dirname "$0")"
 dotnet build tests/BelviLor.Tests/BelviLor.Tests.vbproj
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-export LANG=en_US.UTF-8 FONTCONFIG_FILE="$PWD/002_BelviLor/src/fonts.conf"
+export LANG=en_US.UTF-8 FONTCONFIG_FILE="$PWD/BelviLor/fonts.conf"
 log=$(mktemp)
 mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
     tests/BelviLor.Tests/bin/Debug/net48/BelviLor.Tests.dll -parallel none 2>&1 | tee "$log"
