@@ -69,11 +69,11 @@ Partial Class Form2
     Friend WithEvents discount15 As System.Windows.Forms.TextBox
     Friend WithEvents price14 As System.Windows.Forms.TextBox
     Friend WithEvents discount14 As System.Windows.Forms.TextBox
-    Friend WithEvents QuantityBox18 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityBox17 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityBox16 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityBox15 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityBox14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty18 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty17 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty14 As System.Windows.Forms.NumericUpDown
     Friend WithEvents item09 As CompletionCombo.CompletionCombo
     Friend WithEvents item10 As CompletionCombo.CompletionCombo
     Friend WithEvents item11 As CompletionCombo.CompletionCombo

@@ -87,14 +87,14 @@ Partial Class Form2
         Me.Label16 = New System.Windows.Forms.Label
         Me.Label15 = New System.Windows.Forms.Label
         Me.Label14 = New System.Windows.Forms.Label
-        Me.QuantityInput08 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput07 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput06 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput05 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput04 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput03 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput02 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityInput01 = New System.Windows.Forms.NumericUpDown
+        Me.qty08 = New System.Windows.Forms.NumericUpDown
+        Me.qty07 = New System.Windows.Forms.NumericUpDown
+        Me.qty06 = New System.Windows.Forms.NumericUpDown
+        Me.qty05 = New System.Windows.Forms.NumericUpDown
+        Me.qty04 = New System.Windows.Forms.NumericUpDown
+        Me.qty03 = New System.Windows.Forms.NumericUpDown
+        Me.qty02 = New System.Windows.Forms.NumericUpDown
+        Me.qty01 = New System.Windows.Forms.NumericUpDown
         Me.addtlChargesText = New System.Windows.Forms.RichTextBox
         Me.Label45 = New System.Windows.Forms.Label
         Me.Label46 = New System.Windows.Forms.Label
@@ -142,17 +142,17 @@ Partial Class Form2
         Me.price14 = New System.Windows.Forms.TextBox
         Me.Label60 = New System.Windows.Forms.Label
         Me.discount14 = New System.Windows.Forms.TextBox
-        Me.QuantityBox18 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityBox17 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityBox16 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityBox15 = New System.Windows.Forms.NumericUpDown
-        Me.QuantityBox14 = New System.Windows.Forms.NumericUpDown
+        Me.qty18 = New System.Windows.Forms.NumericUpDown
+        Me.qty17 = New System.Windows.Forms.NumericUpDown
+        Me.qty16 = New System.Windows.Forms.NumericUpDown
+        Me.qty15 = New System.Windows.Forms.NumericUpDown
+        Me.qty14 = New System.Windows.Forms.NumericUpDown
         Me.Label61 = New System.Windows.Forms.Label
-        Me.MeasureBox18 = New System.Windows.Forms.TextBox
-        Me.MeasureBox17 = New System.Windows.Forms.TextBox
-        Me.MeasureBox16 = New System.Windows.Forms.TextBox
-        Me.MeasureBox15 = New System.Windows.Forms.TextBox
-        Me.MeasureBox14 = New System.Windows.Forms.TextBox
+        Me.dwt18 = New System.Windows.Forms.TextBox
+        Me.dwt17 = New System.Windows.Forms.TextBox
+        Me.dwt16 = New System.Windows.Forms.TextBox
+        Me.dwt15 = New System.Windows.Forms.TextBox
+        Me.dwt14 = New System.Windows.Forms.TextBox
         Me.Label62 = New System.Windows.Forms.Label
         Me.lblTotal = New System.Windows.Forms.Label
         Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider
@@ -167,20 +167,20 @@ Partial Class Form2
         CType(Me.qty10, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.qty09, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
-        CType(Me.QuantityInput08, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput07, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput06, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput05, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput04, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput03, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput02, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityInput01, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty08, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty07, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty06, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty05, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty04, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty03, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty02, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty01, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox3.SuspendLayout()
-        CType(Me.QuantityBox18, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityBox17, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityBox16, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityBox15, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.QuantityBox14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.qty14, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Label1
@@ -626,14 +626,14 @@ Partial Class Form2
         Me.GroupBox1.Controls.Add(Me.Label16)
         Me.GroupBox1.Controls.Add(Me.Label15)
         Me.GroupBox1.Controls.Add(Me.Label14)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput08)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput07)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput06)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput05)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput04)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput03)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput02)
-        Me.GroupBox1.Controls.Add(Me.QuantityInput01)
+        Me.GroupBox1.Controls.Add(Me.qty08)
+        Me.GroupBox1.Controls.Add(Me.qty07)
+        Me.GroupBox1.Controls.Add(Me.qty06)
+        Me.GroupBox1.Controls.Add(Me.qty05)
+        Me.GroupBox1.Controls.Add(Me.qty04)
+        Me.GroupBox1.Controls.Add(Me.qty03)
+        Me.GroupBox1.Controls.Add(Me.qty02)
+        Me.GroupBox1.Controls.Add(Me.qty01)
         Me.GroupBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.Location = New System.Drawing.Point(24, 48)
         Me.GroupBox1.Name = "GroupBox1"
@@ -1018,69 +1018,69 @@ Partial Class Form2
         Me.Label14.TabIndex = 104
         Me.Label14.Text = "$"
         '
-        'QuantityInput08
+        'qty08
         '
-        Me.QuantityInput08.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput08.Location = New System.Drawing.Point(24, 304)
-        Me.QuantityInput08.Name = "qty08"
-        Me.QuantityInput08.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput08.TabIndex = 100
+        Me.qty08.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty08.Location = New System.Drawing.Point(24, 304)
+        Me.qty08.Name = "qty08"
+        Me.qty08.Size = New System.Drawing.Size(48, 23)
+        Me.qty08.TabIndex = 100
         '
-        'QuantityInput07
+        'qty07
         '
-        Me.QuantityInput07.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput07.Location = New System.Drawing.Point(24, 264)
-        Me.QuantityInput07.Name = "qty07"
-        Me.QuantityInput07.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput07.TabIndex = 96
+        Me.qty07.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty07.Location = New System.Drawing.Point(24, 264)
+        Me.qty07.Name = "qty07"
+        Me.qty07.Size = New System.Drawing.Size(48, 23)
+        Me.qty07.TabIndex = 96
         '
-        'QuantityInput06
+        'qty06
         '
-        Me.QuantityInput06.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput06.Location = New System.Drawing.Point(24, 224)
-        Me.QuantityInput06.Name = "qty06"
-        Me.QuantityInput06.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput06.TabIndex = 92
+        Me.qty06.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty06.Location = New System.Drawing.Point(24, 224)
+        Me.qty06.Name = "qty06"
+        Me.qty06.Size = New System.Drawing.Size(48, 23)
+        Me.qty06.TabIndex = 92
         '
-        'QuantityInput05
+        'qty05
         '
-        Me.QuantityInput05.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput05.Location = New System.Drawing.Point(24, 184)
-        Me.QuantityInput05.Name = "qty05"
-        Me.QuantityInput05.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput05.TabIndex = 88
+        Me.qty05.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty05.Location = New System.Drawing.Point(24, 184)
+        Me.qty05.Name = "qty05"
+        Me.qty05.Size = New System.Drawing.Size(48, 23)
+        Me.qty05.TabIndex = 88
         '
-        'QuantityInput04
+        'qty04
         '
-        Me.QuantityInput04.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput04.Location = New System.Drawing.Point(24, 144)
-        Me.QuantityInput04.Name = "qty04"
-        Me.QuantityInput04.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput04.TabIndex = 84
+        Me.qty04.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty04.Location = New System.Drawing.Point(24, 144)
+        Me.qty04.Name = "qty04"
+        Me.qty04.Size = New System.Drawing.Size(48, 23)
+        Me.qty04.TabIndex = 84
         '
-        'QuantityInput03
+        'qty03
         '
-        Me.QuantityInput03.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput03.Location = New System.Drawing.Point(24, 104)
-        Me.QuantityInput03.Name = "qty03"
-        Me.QuantityInput03.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput03.TabIndex = 80
+        Me.qty03.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty03.Location = New System.Drawing.Point(24, 104)
+        Me.qty03.Name = "qty03"
+        Me.qty03.Size = New System.Drawing.Size(48, 23)
+        Me.qty03.TabIndex = 80
         '
-        'QuantityInput02
+        'qty02
         '
-        Me.QuantityInput02.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput02.Location = New System.Drawing.Point(24, 64)
-        Me.QuantityInput02.Name = "qty02"
-        Me.QuantityInput02.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput02.TabIndex = 76
+        Me.qty02.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty02.Location = New System.Drawing.Point(24, 64)
+        Me.qty02.Name = "qty02"
+        Me.qty02.Size = New System.Drawing.Size(48, 23)
+        Me.qty02.TabIndex = 76
         '
-        'QuantityInput01
+        'qty01
         '
-        Me.QuantityInput01.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityInput01.Location = New System.Drawing.Point(24, 24)
-        Me.QuantityInput01.Name = "qty01"
-        Me.QuantityInput01.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityInput01.TabIndex = 72
+        Me.qty01.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty01.Location = New System.Drawing.Point(24, 24)
+        Me.qty01.Name = "qty01"
+        Me.qty01.Size = New System.Drawing.Size(48, 23)
+        Me.qty01.TabIndex = 72
         '
         'addtlChargesText
         '
@@ -1162,17 +1162,17 @@ Partial Class Form2
         Me.GroupBox3.Controls.Add(Me.price14)
         Me.GroupBox3.Controls.Add(Me.Label60)
         Me.GroupBox3.Controls.Add(Me.discount14)
-        Me.GroupBox3.Controls.Add(Me.QuantityBox18)
-        Me.GroupBox3.Controls.Add(Me.QuantityBox17)
-        Me.GroupBox3.Controls.Add(Me.QuantityBox16)
-        Me.GroupBox3.Controls.Add(Me.QuantityBox15)
-        Me.GroupBox3.Controls.Add(Me.QuantityBox14)
+        Me.GroupBox3.Controls.Add(Me.qty18)
+        Me.GroupBox3.Controls.Add(Me.qty17)
+        Me.GroupBox3.Controls.Add(Me.qty16)
+        Me.GroupBox3.Controls.Add(Me.qty15)
+        Me.GroupBox3.Controls.Add(Me.qty14)
         Me.GroupBox3.Controls.Add(Me.Label61)
-        Me.GroupBox3.Controls.Add(Me.MeasureBox18)
-        Me.GroupBox3.Controls.Add(Me.MeasureBox17)
-        Me.GroupBox3.Controls.Add(Me.MeasureBox16)
-        Me.GroupBox3.Controls.Add(Me.MeasureBox15)
-        Me.GroupBox3.Controls.Add(Me.MeasureBox14)
+        Me.GroupBox3.Controls.Add(Me.dwt18)
+        Me.GroupBox3.Controls.Add(Me.dwt17)
+        Me.GroupBox3.Controls.Add(Me.dwt16)
+        Me.GroupBox3.Controls.Add(Me.dwt15)
+        Me.GroupBox3.Controls.Add(Me.dwt14)
         Me.GroupBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox3.Location = New System.Drawing.Point(24, 640)
         Me.GroupBox3.Name = "GroupBox3"
@@ -1569,45 +1569,45 @@ Partial Class Form2
         Me.discount14.TabIndex = 56
         Me.discount14.Text = ""
         '
-        'QuantityBox18
+        'qty18
         '
-        Me.QuantityBox18.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityBox18.Location = New System.Drawing.Point(24, 200)
-        Me.QuantityBox18.Name = "qty18"
-        Me.QuantityBox18.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityBox18.TabIndex = 77
+        Me.qty18.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty18.Location = New System.Drawing.Point(24, 200)
+        Me.qty18.Name = "qty18"
+        Me.qty18.Size = New System.Drawing.Size(48, 23)
+        Me.qty18.TabIndex = 77
         '
-        'QuantityBox17
+        'qty17
         '
-        Me.QuantityBox17.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityBox17.Location = New System.Drawing.Point(24, 160)
-        Me.QuantityBox17.Name = "qty17"
-        Me.QuantityBox17.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityBox17.TabIndex = 71
+        Me.qty17.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty17.Location = New System.Drawing.Point(24, 160)
+        Me.qty17.Name = "qty17"
+        Me.qty17.Size = New System.Drawing.Size(48, 23)
+        Me.qty17.TabIndex = 71
         '
-        'QuantityBox16
+        'qty16
         '
-        Me.QuantityBox16.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityBox16.Location = New System.Drawing.Point(24, 120)
-        Me.QuantityBox16.Name = "qty16"
-        Me.QuantityBox16.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityBox16.TabIndex = 65
+        Me.qty16.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty16.Location = New System.Drawing.Point(24, 120)
+        Me.qty16.Name = "qty16"
+        Me.qty16.Size = New System.Drawing.Size(48, 23)
+        Me.qty16.TabIndex = 65
         '
-        'QuantityBox15
+        'qty15
         '
-        Me.QuantityBox15.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityBox15.Location = New System.Drawing.Point(24, 80)
-        Me.QuantityBox15.Name = "qty15"
-        Me.QuantityBox15.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityBox15.TabIndex = 59
+        Me.qty15.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty15.Location = New System.Drawing.Point(24, 80)
+        Me.qty15.Name = "qty15"
+        Me.qty15.Size = New System.Drawing.Size(48, 23)
+        Me.qty15.TabIndex = 59
         '
-        'QuantityBox14
+        'qty14
         '
-        Me.QuantityBox14.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.QuantityBox14.Location = New System.Drawing.Point(24, 40)
-        Me.QuantityBox14.Name = "qty14"
-        Me.QuantityBox14.Size = New System.Drawing.Size(48, 23)
-        Me.QuantityBox14.TabIndex = 53
+        Me.qty14.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.qty14.Location = New System.Drawing.Point(24, 40)
+        Me.qty14.Name = "qty14"
+        Me.qty14.Size = New System.Drawing.Size(48, 23)
+        Me.qty14.TabIndex = 53
         '
         'Label61
         '
@@ -1618,45 +1618,45 @@ Partial Class Form2
         Me.Label61.TabIndex = 88
         Me.Label61.Text = "$"
         '
-        'MeasureBox18
+        'dwt18
         '
-        Me.MeasureBox18.Location = New System.Drawing.Point(536, 200)
-        Me.MeasureBox18.Name = "dwt18"
-        Me.MeasureBox18.Size = New System.Drawing.Size(40, 23)
-        Me.MeasureBox18.TabIndex = 81
-        Me.MeasureBox18.Text = ""
+        Me.dwt18.Location = New System.Drawing.Point(536, 200)
+        Me.dwt18.Name = "dwt18"
+        Me.dwt18.Size = New System.Drawing.Size(40, 23)
+        Me.dwt18.TabIndex = 81
+        Me.dwt18.Text = ""
         '
-        'MeasureBox17
+        'dwt17
         '
-        Me.MeasureBox17.Location = New System.Drawing.Point(536, 160)
-        Me.MeasureBox17.Name = "dwt17"
-        Me.MeasureBox17.Size = New System.Drawing.Size(40, 23)
-        Me.MeasureBox17.TabIndex = 75
-        Me.MeasureBox17.Text = ""
+        Me.dwt17.Location = New System.Drawing.Point(536, 160)
+        Me.dwt17.Name = "dwt17"
+        Me.dwt17.Size = New System.Drawing.Size(40, 23)
+        Me.dwt17.TabIndex = 75
+        Me.dwt17.Text = ""
         '
-        'MeasureBox16
+        'dwt16
         '
-        Me.MeasureBox16.Location = New System.Drawing.Point(536, 120)
-        Me.MeasureBox16.Name = "dwt16"
-        Me.MeasureBox16.Size = New System.Drawing.Size(40, 23)
-        Me.MeasureBox16.TabIndex = 69
-        Me.MeasureBox16.Text = ""
+        Me.dwt16.Location = New System.Drawing.Point(536, 120)
+        Me.dwt16.Name = "dwt16"
+        Me.dwt16.Size = New System.Drawing.Size(40, 23)
+        Me.dwt16.TabIndex = 69
+        Me.dwt16.Text = ""
         '
-        'MeasureBox15
+        'dwt15
         '
-        Me.MeasureBox15.Location = New System.Drawing.Point(536, 80)
-        Me.MeasureBox15.Name = "dwt15"
-        Me.MeasureBox15.Size = New System.Drawing.Size(40, 23)
-        Me.MeasureBox15.TabIndex = 63
-        Me.MeasureBox15.Text = ""
+        Me.dwt15.Location = New System.Drawing.Point(536, 80)
+        Me.dwt15.Name = "dwt15"
+        Me.dwt15.Size = New System.Drawing.Size(40, 23)
+        Me.dwt15.TabIndex = 63
+        Me.dwt15.Text = ""
         '
-        'MeasureBox14
+        'dwt14
         '
-        Me.MeasureBox14.Location = New System.Drawing.Point(536, 40)
-        Me.MeasureBox14.Name = "dwt14"
-        Me.MeasureBox14.Size = New System.Drawing.Size(40, 23)
-        Me.MeasureBox14.TabIndex = 57
-        Me.MeasureBox14.Text = ""
+        Me.dwt14.Location = New System.Drawing.Point(536, 40)
+        Me.dwt14.Name = "dwt14"
+        Me.dwt14.Size = New System.Drawing.Size(40, 23)
+        Me.dwt14.TabIndex = 57
+        Me.dwt14.Text = ""
         '
         'Label62
         '
@@ -1752,20 +1752,20 @@ Partial Class Form2
         CType(Me.qty10, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.qty09, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox1.ResumeLayout(False)
-        CType(Me.QuantityInput08, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput07, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput06, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput05, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput04, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput03, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput02, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityInput01, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty08, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty07, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty06, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty05, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty04, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty03, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty02, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty01, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox3.ResumeLayout(False)
-        CType(Me.QuantityBox18, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityBox17, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityBox16, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityBox15, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.QuantityBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.qty14, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub

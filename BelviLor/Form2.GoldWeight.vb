@@ -2,8 +2,8 @@ Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub dwt_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MeasureBox14.Validating, _
-            MeasureBox15.Validating, MeasureBox16.Validating, MeasureBox17.Validating, MeasureBox18.Validating
+    Private Sub dwt_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dwt14.Validating, _
+            dwt15.Validating, dwt16.Validating, dwt17.Validating, dwt18.Validating
         Dim curControl As Control
         ' Relies on tab order, which runs price, (curControl), pennyweight, then grain. The unit
         ' price is written two controls before this box.
@@ -87,8 +87,8 @@ Partial Public Class Form2
     End Sub
 
     'initialize error provider
-    Private Sub dwt_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MeasureBox14.Validated, _
-    MeasureBox15.Validated, MeasureBox16.Validated, MeasureBox17.Validated, MeasureBox18.Validated
+    Private Sub dwt_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles dwt14.Validated, _
+    dwt15.Validated, dwt16.Validated, dwt17.Validated, dwt18.Validated
         ' Removes the error icon once the entry has passed validation.
         ErrorProvider1.SetError(sender, "")
 
@@ -97,8 +97,8 @@ Partial Public Class Form2
 
     'initialize this textbox
     ' allows backspace over sole characters initially
-    Private Sub dwt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MeasureBox14.TextChanged, _
-    MeasureBox15.TextChanged, MeasureBox16.TextChanged, MeasureBox17.TextChanged, MeasureBox18.TextChanged
+    Private Sub dwt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dwt14.TextChanged, _
+    dwt15.TextChanged, dwt16.TextChanged, dwt17.TextChanged, dwt18.TextChanged
         Dim itemNumber As Int16 = stripLastTwoDigits(sender.Name)
 
         ' Fills an empty grain box with "0" so that Single.Parse in the validating handler never

@@ -283,7 +283,7 @@ Partial Public Class Form2
     ''' Recomputes the line total from the stored unit price whenever the quantity changes.
     ''' item_SelectedValueChanged also calls this directly.
     ''' </summary>
-    Private Sub qty_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qty09.ValueChanged, qty10.ValueChanged, qty11.ValueChanged, qty12.ValueChanged, qty13.ValueChanged, QuantityBox14.ValueChanged, QuantityBox15.ValueChanged, QuantityBox16.ValueChanged, QuantityBox17.ValueChanged, QuantityBox18.ValueChanged, QuantityInput08.ValueChanged, QuantityInput07.ValueChanged, QuantityInput06.ValueChanged, QuantityInput05.ValueChanged, QuantityInput04.ValueChanged, QuantityInput03.ValueChanged, QuantityInput02.ValueChanged, QuantityInput01.ValueChanged
+    Private Sub qty_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qty09.ValueChanged, qty10.ValueChanged, qty11.ValueChanged, qty12.ValueChanged, qty13.ValueChanged, qty14.ValueChanged, qty15.ValueChanged, qty16.ValueChanged, qty17.ValueChanged, qty18.ValueChanged, qty08.ValueChanged, qty07.ValueChanged, qty06.ValueChanged, qty05.ValueChanged, qty04.ValueChanged, qty03.ValueChanged, qty02.ValueChanged, qty01.ValueChanged
         'resets currPrice in priceList whenever qty value is changed
         Dim itemNum As Short
         itemNum = stripLastTwoDigits(sender.Name)                       'takes index in array from the control name
@@ -298,7 +298,7 @@ Partial Public Class Form2
     ''' Repeats the ValueChanged update when the quantity box loses focus, so the stored quantity
     ''' matches the box.
     ''' </summary>
-    Private Sub qty_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles qty09.Validating, qty10.Validating, qty11.Validating, qty12.Validating, qty13.Validating, QuantityBox14.Validating, QuantityBox15.Validating, QuantityBox16.Validating, QuantityBox17.Validating, QuantityBox18.Validating, QuantityInput08.Validating, QuantityInput07.Validating, QuantityInput06.Validating, QuantityInput05.Validating, QuantityInput04.Validating, QuantityInput03.Validating, QuantityInput02.Validating, QuantityInput01.Validating
+    Private Sub qty_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles qty09.Validating, qty10.Validating, qty11.Validating, qty12.Validating, qty13.Validating, qty14.Validating, qty15.Validating, qty16.Validating, qty17.Validating, qty18.Validating, qty08.Validating, qty07.Validating, qty06.Validating, qty05.Validating, qty04.Validating, qty03.Validating, qty02.Validating, qty01.Validating
         'this was needed to ensure the proper quantity multiplied with the price is correct
         Dim itemNum As Short
         itemNum = stripLastTwoDigits(sender.Name)                       'takes index in array from the control name

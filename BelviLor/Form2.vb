@@ -81,21 +81,21 @@ Partial Public Class Form2 : Inherits System.Windows.Forms.Form
     Friend WithEvents grain14 As System.Windows.Forms.TextBox
     Friend WithEvents Label63 As System.Windows.Forms.Label
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents MeasureBox14 As System.Windows.Forms.TextBox
-    Friend WithEvents MeasureBox15 As System.Windows.Forms.TextBox
-    Friend WithEvents MeasureBox16 As System.Windows.Forms.TextBox
-    Friend WithEvents MeasureBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents MeasureBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents dwt14 As System.Windows.Forms.TextBox
+    Friend WithEvents dwt15 As System.Windows.Forms.TextBox
+    Friend WithEvents dwt16 As System.Windows.Forms.TextBox
+    Friend WithEvents dwt17 As System.Windows.Forms.TextBox
+    Friend WithEvents dwt18 As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents btnPreview As System.Windows.Forms.Button
-    Friend WithEvents QuantityInput01 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput02 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput03 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput04 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput05 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput06 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput07 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents QuantityInput08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty01 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents qty08 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
@@ -130,7 +130,7 @@ Partial Public Class Form2 : Inherits System.Windows.Forms.Form
     Public Const goldSize As Integer = 5
     ''' <summary>
     ''' Gold rows take the last goldSize slots: 19 - 5 = 14. This lines up with the gold-row
-    ''' controls numbered 14 to 18 (grain14-18, MeasureBox14-18, QuantityBox14-18). Changing either
+    ''' controls numbered 14 to 18 (grain14-18, dwt14-18, qty14-18). Changing either
     ''' constant moves that boundary.
     ''' </summary>
     Public Const goldStartIndex As Short = arraySize - goldSize

@@ -43,9 +43,9 @@ Public MustInherit Class OpenInvoiceTest
     Protected Sub FillCrownBridgesAndGold()
         Choose(items.item01, "Cr")
         Choose(items.item02, "Br")
-        items.QuantityInput02.Value = 3
+        items.qty02.Value = 3
         Choose(items.item14, "Go")
-        Assert.True(Enter(items.MeasureBox14, "3"))
+        Assert.True(Enter(items.dwt14, "3"))
         Assert.True(Enter(items.grain14, "12"))
     End Sub
 End Class
@@ -66,9 +66,9 @@ Public Class InvoiceTests
         Choose(items.item01, "Cr")
         Assert.Equal("Crown", items.item01.Text)
         Assert.Equal("50.00", items.price01.Text)
-        Assert.Equal(1D, items.QuantityInput01.Value)
+        Assert.Equal(1D, items.qty01.Value)
         Choose(items.item02, "Br")
-        items.QuantityInput02.Value = 3
+        items.qty02.Value = 3
 
         Assert.Equal(240.0F, Form2.prices(1))
         Assert.Equal("290.00", items.lblTotal.Text)
@@ -77,7 +77,7 @@ Public Class InvoiceTests
         Assert.Equal("290.00", Form2.strTotal)
 
         Choose(items.item02, "\b")
-        Assert.Equal({"", "", 0D}, {items.price02.Text, items.discount02.Text, items.QuantityInput02.Value})
+        Assert.Equal({"", "", 0D}, {items.price02.Text, items.discount02.Text, items.qty02.Value})
         Assert.Equal("50.00", items.lblTotal.Text)
 
         Choose(items.item09, "Ni")
@@ -141,30 +141,30 @@ Public Class InvoiceTests
         Assert.Equal("Gold Crown - CR. DWT 3.12", Form2.itemList(13).item)
         Assert.Equal("395.00", items.lblTotal.Text)
 
-        Assert.False(Enter(items.MeasureBox14, "1.5"))
-        Assert.Equal("You have to have a whole number here.  Decimal points are not allowed.", items.ErrorProvider1.GetError(items.MeasureBox14))
-        items.MeasureBox14.Text = "3"
+        Assert.False(Enter(items.dwt14, "1.5"))
+        Assert.Equal("You have to have a whole number here.  Decimal points are not allowed.", items.ErrorProvider1.GetError(items.dwt14))
+        items.dwt14.Text = "3"
 
-        Assert.True(Enter(items.MeasureBox15, "2"))
+        Assert.True(Enter(items.dwt15, "2"))
         Assert.Equal("Enter a price for 1 pennyweight BEFORE setting pennyweight amount.", Messages.Single())
-        Assert.Equal("", items.MeasureBox15.Text)
+        Assert.Equal("", items.dwt15.Text)
 
         ' Each row keeps its own item and price through weighing, passing an empty weight box and
         ' re-weighing; typing "Gold I" passes "Gold Crown" on the way.
         Choose(items.item15, "Gold I")
-        Assert.True(Enter(items.MeasureBox15, ""))
+        Assert.True(Enter(items.dwt15, ""))
         Assert.Equal("Gold Inlay", Form2.itemList(14).item)
-        Assert.True(Enter(items.MeasureBox15, "2"))
+        Assert.True(Enter(items.dwt15, "2"))
         Assert.Equal({"Gold Inlay - CR. DWT 2.0", "40"}, {Form2.itemList(14).item, items.price15.Text})
-        Assert.True(Enter(items.MeasureBox14, "4"))
+        Assert.True(Enter(items.dwt14, "4"))
         Assert.True(Enter(items.grain14, "6"))
         Assert.Equal("Gold Crown - CR. DWT 4.6", Form2.itemList(13).item)
 
         ' An emptied weight box counts as 0 in the price, the line and the total.
-        Assert.True(Enter(items.MeasureBox14, ""))
-        Assert.Equal({"Gold Crown - CR. DWT 0.6", "7.5", "0"}, {Form2.itemList(13).item, items.price14.Text, items.MeasureBox14.Text})
+        Assert.True(Enter(items.dwt14, ""))
+        Assert.Equal({"Gold Crown - CR. DWT 0.6", "7.5", "0"}, {Form2.itemList(13).item, items.price14.Text, items.dwt14.Text})
         Assert.Equal("337.50", items.lblTotal.Text)
-        Assert.True(Enter(items.MeasureBox14, "4"))
+        Assert.True(Enter(items.dwt14, "4"))
         Assert.True(Enter(items.grain14, ""))
         Assert.Equal({"Gold Crown - CR. DWT 4.0", "120"}, {Form2.itemList(13).item, items.price14.Text})
     End Sub
