@@ -96,9 +96,9 @@ Partial Public Class Form2
     ''' Short.Parse throws. The result is 1-based, so callers subtract 1 for array slots.
     ''' </summary>
     Private Function stripLastTwoDigits(ByVal name As String) As Short
-        Dim tensDigit As Char = name.Chars(name.Length - 1) 'last 2 char in string
-        Dim onesDigit As Char = name.Chars(name.Length - 2)
-        Dim nameNum As String = onesDigit & tensDigit       'append only the last 2 chars in the string
+        Dim onesDigit As Char = name.Chars(name.Length - 1) 'last 2 char in string
+        Dim tensDigit As Char = name.Chars(name.Length - 2)
+        Dim nameNum As String = tensDigit & onesDigit       'append only the last 2 chars in the string
         Return Short.Parse(nameNum)
     End Function
 
@@ -150,18 +150,18 @@ Partial Public Class Form2
         Dim category As Short
         ' Both neighbours are found by tab order: the previous control must be the row's quantity
         ' box and the next one its price box. Changing the tab order breaks this lookup.
-        Dim txtBox As Control = GetNextControl(CType(sender, Control), False)       'get matching qty numupdown
-        Dim qtybox As Control = GetNextControl(CType(sender, Control), True)        'get matching price textbox
-        Dim dollarsignBox As Control = GetNextControl(qtybox, True)                 'gets dollar sign textboxes for each row for clearing them along with price textboxes
+        Dim qtyBox As Control = GetNextControl(CType(sender, Control), False)       'get matching qty numupdown
+        Dim priceBox As Control = GetNextControl(CType(sender, Control), True)        'get matching price textbox
+        Dim dollarsignBox As Control = GetNextControl(priceBox, True)                 'gets dollar sign textboxes for each row for clearing them along with price textboxes
         itemNum = stripLastTwoDigits(sender.Name)           'gets item index from name of item combobox
 
         itemList(itemNum - 1).item = sender.Text
         ' An emptied combo clears the whole row: price, dollar signs, quantity and the stored
         ' values, so the total drops that line.
         If sender.Text = Nothing Then                               'if emptied combobox
-            qtybox.Text = Nothing
+            priceBox.Text = Nothing
             dollarsignBox.Text = Nothing                            'clear:price textbox,qty spinbox, set lists to 0 in index of item
-            CType(txtBox, NumericUpDown).Value = 0
+            CType(qtyBox, NumericUpDown).Value = 0
             prices(itemNum - 1) = 0
             itemList(itemNum - 1).quantity = 0
             itemList(itemNum - 1).price = 0
@@ -181,7 +181,7 @@ Partial Public Class Form2
                 category = 3
             End If
             ' The same lookup feeds both the shown price text and the stored unit price.
-            qtybox.Text = Format(setPriceInTxtBox(sender.SelectedIndex, category), "0.00")       'send the category and selected index in OG list to property format and set price for combo selection
+            priceBox.Text = Format(setPriceInTxtBox(sender.SelectedIndex, category), "0.00")       'send the category and selected index in OG list to property format and set price for combo selection
             prices(itemNum - 1) = setPriceInTxtBox(sender.SelectedIndex, category)
             itemList(itemNum - 1).price = prices(itemNum - 1)       'puts back into structure
             If itemNum > 13 And itemNum < arraySize Then baseGoldPrice(itemNum - 14) = itemList(itemNum - 1).price
@@ -190,11 +190,11 @@ Partial Public Class Form2
         ' prices. The Else branch runs that handler directly and exits. So the total refresh below
         ' runs only on the path where the quantity was just set to 1; a changed item's gold base
         ' price is set above.
-        If CType(txtBox, NumericUpDown).Value = 0 And (Not sender.Text = Nothing) Then      'set qty to 1 if unset
-            CType(txtBox, NumericUpDown).Value = 1
+        If CType(qtyBox, NumericUpDown).Value = 0 And (Not sender.Text = Nothing) Then      'set qty to 1 if unset
+            CType(qtyBox, NumericUpDown).Value = 1
             itemList(itemNum - 1).quantity = 1   'set structure qty to 1
         Else
-            qty_ValueChanged(txtBox, Nothing)    'raise event so that an update can be run to avoid code duplication
+            qty_ValueChanged(qtyBox, Nothing)    'raise event so that an update can be run to avoid code duplication
             Exit Sub
         End If
         updateTotal()                                           'call function to update invoice total
