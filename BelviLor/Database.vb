@@ -113,7 +113,6 @@ Module Database
     ''' <returns>true if write/update sucessful, false if it fails</returns>
     Public Function writeToDatabase(ByVal inv As structs.Invoice, _
     ByVal addORupdate As Boolean) As Boolean
-        Dim Query As String
         Console.Write("writing invoice to database...")
         Try
             oOleDbConnection.Open()
@@ -129,7 +128,6 @@ Module Database
             "UPDATE InvoiceCount SET invCount = " & (inv.invoiceID + 1) & _
             " WHERE invCount = " & inv.invoiceID
 
-            Dim cmd As New OleDbCommand(Query, oOleDbConnection)
             Dim cmdInsert As New OleDbCommand(InsertInvoice, oOleDbConnection)
             cmdInsert.Parameters.AddWithValue("@invoiceID", inv.invoiceID)
             ' CStr formats the date with the current culture, so the stored text follows the
@@ -142,13 +140,6 @@ Module Database
             cmdInsert.Parameters.AddWithValue("@docID", inv.docID)
             cmdInsert.Parameters.AddWithValue("@patient", If(inv.patient, ""))
             Dim cmdCounter As New OleDbCommand(UpdateCount, oOleDbConnection)
-
-            Dim da As New OleDbDataAdapter
-            Dim ds As New DataSet
-            Dim cb As New OleDbCommandBuilder(da)
-
-            da.SelectCommand = cmd
-            da.InsertCommand = cmdInsert
 
             ' The insert and the counter update run outside a transaction. If the counter update
             ' throws, the invoice row stays written and the method returns False.
@@ -323,14 +314,12 @@ Module Database
 
         Console.Write("reading database...")
         Try
-            Dim sConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=mcdata.mdb;" & "User ID=Admin;Password="
             ' This replaces the shared connection object, and all later writes use the new one.
             oOleDbConnection = New OleDbConnection(sConnString)
 
             oOleDbConnection.Open()
 
-            Dim Query As String = SQLSelectCmd
-            Dim cmd As New OleDbCommand(Query, oOleDbConnection)
+            Dim cmd As New OleDbCommand(SQLSelectCmd, oOleDbConnection)
             Dim da As New OleDbDataAdapter
             Dim ds As New DataSet
             da.SelectCommand = cmd
@@ -360,7 +349,6 @@ Module Database
         Dim bool As Boolean = True
         Try
 
-            Dim sConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=mcdata.mdb;" & "User ID=Admin;Password="
             oOleDbConnection = New OleDbConnection(sConnString)
             oOleDbConnection.Open()
 
@@ -432,8 +420,7 @@ Module Database
         Try
             cn.Open()
             cmd.ExecuteNonQuery()
-            ' 64 shows the information icon.
-            MsgBox("Database created successfully", 64, "SQL Database Status")
+            MsgBox("Database created successfully", MsgBoxStyle.Information, "SQL Database Status")
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally

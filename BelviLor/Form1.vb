@@ -116,8 +116,6 @@ Partial Public Class Form1
     Private Sub txtDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDate.Validating
 
         Try 'try converting the date
-            Dim s As String = sender.Text ' This is the date string.  we need to convert it to the printers format.
-
             Dim arr As String() = sender.Text.Split("/") 'array delimited by slashes
 
             ' With fewer than three parts, arr(2) below throws and the Catch shows "Enter a

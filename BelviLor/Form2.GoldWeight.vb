@@ -11,9 +11,7 @@ Partial Public Class Form2
 
 
         Dim c() As Char = sender.Text.ToCharArray
-        Dim myNum As Boolean = False
 
-        Dim orderNumber As Int16 = 0
         Dim ui As Int32
         Dim itemNumber As Int16 = stripLastTwoDigits(sender.Name)
 
@@ -29,7 +27,7 @@ Partial Public Class Form2
         If Not sender.Text = "" Then
             ' Only the digits 0-9 pass. A decimal point is checked first so it gets its own
             ' message. Setting e.Cancel keeps focus here until the entry is fixed.
-            For ui = 0 To CInt(c.GetUpperBound(0))
+            For ui = 0 To c.GetUpperBound(0)
                 'if a decimal point is entered
                 If c(ui).ToString Like "." Then
                     debug.Text = "need a whole number there"
@@ -50,9 +48,9 @@ Partial Public Class Form2
             ' grain, rounded to cents. For example, base 50, 3 dwt and 12 grains gives 150 + 25 =
             ' 175.00.
             itemList(itemNumber - 1).price = Math.Round( _
-            baseGoldPrice(CInt(itemNumber - 14)) * _
+            baseGoldPrice(itemNumber - goldStartIndex) * _
             Single.Parse(sender.Text) + _
-            (Single.Parse(Me.GetNextControl(sender, True).Text) / 24.0) * baseGoldPrice(CInt(itemNumber - 14)) _
+            (Single.Parse(Me.GetNextControl(sender, True).Text) / 24.0) * baseGoldPrice(itemNumber - goldStartIndex) _
             , 2)
             ' The line total is the unit price times the quantity.
             prices(itemNumber - 1) = itemList(itemNumber - 1).price * _
@@ -61,20 +59,20 @@ Partial Public Class Form2
             ' Captures the plain description only while it has no weight suffix, so repeated edits
             ' replace the suffix instead of stacking it.
             If itemList(itemNumber - 1).item.IndexOf("CR. DWT") < 0 Then
-                baseItemName(itemNumber - 14) = itemList(itemNumber - 1).item
+                baseItemName(itemNumber - goldStartIndex) = itemList(itemNumber - 1).item
             End If
 
 
             ' Produces a description such as "Crown - CR. DWT 3.12", with pennyweights before the
             ' point and grains after it.
-            itemList(itemNumber - 1).item = (baseItemName(itemNumber - 14) & " - CR. DWT " & sender.Text & "." & Me.GetNextControl(sender, True).Text)
+            itemList(itemNumber - 1).item = (baseItemName(itemNumber - goldStartIndex) & " - CR. DWT " & sender.Text & "." & Me.GetNextControl(sender, True).Text)
             updateTotal()
             frmInvoice.Refresh()
         Else
             ' Clearing the weight of a weighed row counts as 0: the suffix is stripped, the box
             ' shows 0, and the row is priced and described again from it.
             If InStr(itemList(itemNumber - 1).item, "CR. DWT") > 0 Then
-                itemList(itemNumber - 1).item = baseItemName(itemNumber - 14)
+                itemList(itemNumber - 1).item = baseItemName(itemNumber - goldStartIndex)
                 sender.Text = 0
                 dwt_Validating(sender, e)
 
@@ -136,9 +134,7 @@ Partial Public Class Form2
         ' control back. The unit price goes one control further back.
         totalF = Me.GetNextControl(dwtF, False)
         Dim c() As Char = sender.Text.ToCharArray
-        Dim myNum As Boolean = False
 
-        Dim orderNumber As Int16 = 0
         Dim ui As Int32
         Dim itemNumber As Int16 = stripLastTwoDigits(sender.Name)
 
@@ -150,7 +146,7 @@ Partial Public Class Form2
 
         'checks each character in the textbox
         If Not sender.Text = "" Then
-            For ui = 0 To CInt(c.GetUpperBound(0))
+            For ui = 0 To c.GetUpperBound(0)
                 'if a decimal point is entered
                 If c(ui).ToString Like "." Then
                     debug.Text = "need a whole number there"
@@ -168,23 +164,23 @@ Partial Public Class Form2
                 debug.Text = debug.Text & ui
 
             Next ui
-            debug.Text = "grains " & baseGoldPrice(CInt(itemNumber - 14)).ToString
+            debug.Text = "grains " & baseGoldPrice(itemNumber - goldStartIndex).ToString
             'this calculates a unit price based on the value in the textbox and 
             'the pennyweight field to the left of the textbox
             itemList(itemNumber - 1).price = Math.Round( _
-            baseGoldPrice(CInt(itemNumber - 14)) * _
+            baseGoldPrice(itemNumber - goldStartIndex) * _
             Single.Parse(dwtF.Text) + _
-            (Single.Parse(sender.Text) / 24.0) * baseGoldPrice(CInt(itemNumber - 14)) _
+            (Single.Parse(sender.Text) / 24.0) * baseGoldPrice(itemNumber - goldStartIndex) _
             , 2)
             prices(itemNumber - 1) = itemList(itemNumber - 1).price * _
             itemList(itemNumber - 1).quantity
             Me.GetNextControl(totalF, False).Text = itemList(itemNumber - 1).price
             If itemList(itemNumber - 1).item.IndexOf("CR. DWT") < 0 Then
-                baseItemName(itemNumber - 14) = itemList(itemNumber - 1).item
+                baseItemName(itemNumber - goldStartIndex) = itemList(itemNumber - 1).item
             End If
 
 
-            itemList(itemNumber - 1).item = (baseItemName(itemNumber - 14) & " - CR. DWT " & Me.GetNextControl(sender, False).Text & "." & sender.Text)
+            itemList(itemNumber - 1).item = (baseItemName(itemNumber - goldStartIndex) & " - CR. DWT " & Me.GetNextControl(sender, False).Text & "." & sender.Text)
             updateTotal()
             frmInvoice.Refresh()
 
@@ -192,7 +188,7 @@ Partial Public Class Form2
             If InStr(itemList(itemNumber - 1).item, "CR. DWT") = 0 Then
 
             Else
-                itemList(itemNumber - 1).item = baseItemName(itemNumber - 14)
+                itemList(itemNumber - 1).item = baseItemName(itemNumber - goldStartIndex)
                 sender.Text = 0
                 grain_Validating(sender, e)
 

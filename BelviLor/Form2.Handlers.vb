@@ -6,11 +6,6 @@ Imports System.Runtime.InteropServices.Marshal
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-#Region "delegateDeclarations; amplification"
-
-
-#End Region
-
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' prices and itemList are Shared, so every Form2 instance uses the same arrays. This loop
         ' resets them so a new invoice does not carry the previous entries.
@@ -20,7 +15,7 @@ Partial Public Class Form2
             itemList(i).quantity = 0
             itemList(i).item = Nothing
             prices(i) = 0
-            If i < 5 Then
+            If i < goldSize Then
                 baseGoldPrice(i) = 0
             End If
         Next
@@ -150,9 +145,9 @@ Partial Public Class Form2
         Dim category As Short
         ' Both neighbours are found by tab order: the previous control must be the row's quantity
         ' box and the next one its price box. Changing the tab order breaks this lookup.
-        Dim qtyBox As Control = GetNextControl(CType(sender, Control), False)       'get matching qty numupdown
-        Dim priceBox As Control = GetNextControl(CType(sender, Control), True)        'get matching price textbox
-        Dim dollarsignBox As Control = GetNextControl(priceBox, True)                 'gets dollar sign textboxes for each row for clearing them along with price textboxes
+        Dim qtyBox As Control = GetNextControl(sender, False)               'get matching qty numupdown
+        Dim priceBox As Control = GetNextControl(sender, True)              'get matching price textbox
+        Dim dollarsignBox As Control = GetNextControl(priceBox, True)       'gets dollar sign textboxes for each row for clearing them along with price textboxes
         itemNum = stripLastTwoDigits(sender.Name)           'gets item index from name of item combobox
 
         itemList(itemNum - 1).item = sender.Text
@@ -184,7 +179,7 @@ Partial Public Class Form2
             priceBox.Text = Format(setPriceInTxtBox(sender.SelectedIndex, category), "0.00")       'send the category and selected index in OG list to property format and set price for combo selection
             prices(itemNum - 1) = setPriceInTxtBox(sender.SelectedIndex, category)
             itemList(itemNum - 1).price = prices(itemNum - 1)       'puts back into structure
-            If itemNum > 13 And itemNum < arraySize Then baseGoldPrice(itemNum - 14) = itemList(itemNum - 1).price
+            If itemNum > 13 And itemNum < arraySize Then baseGoldPrice(itemNum - goldStartIndex) = itemList(itemNum - 1).price
         End If
         ' Setting Value to 1 raises qty_ValueChanged, which stores the quantity and recomputes
         ' prices. The Else branch runs that handler directly and exits. So the total refresh below
@@ -202,7 +197,7 @@ Partial Public Class Form2
         frmInvoice.Refresh()
         ' Items 14 to 18 fill baseGoldPrice slots 0 to 4.
         If itemNum > 13 And itemNum < arraySize Then             'set gold base price array
-            baseGoldPrice(itemNum - 14) = itemList(itemNum - 1).price
+            baseGoldPrice(itemNum - goldStartIndex) = itemList(itemNum - 1).price
         End If
     End Sub
 
@@ -220,7 +215,7 @@ Partial Public Class Form2
     End Sub
 
     Private Sub price_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles price09.Validating, price10.Validating, price11.Validating, price12.Validating, price13.Validating, price14.Validating, price15.Validating, price16.Validating, price17.Validating, price18.Validating, price19.Validating, price08.Validating, price07.Validating, price06.Validating, price05.Validating, price04.Validating, price03.Validating, price02.Validating, price01.Validating
-        Dim chars() As Char = CType(sender.Text.ToCharArray(), System.Char())   'stores text from vb textbox into array of chars
+        Dim chars() As Char = sender.Text.ToCharArray()   'stores text from vb textbox into array of chars
         Dim decimalCheck As Boolean = False 'flag that checks for decimal points in the sting
         Dim i As Integer
         Dim itemNum As Short = 0                        'reset item index
@@ -252,7 +247,7 @@ Partial Public Class Form2
                 debug.Text = debug.Text & i
             Next
             If itemNum <> arraySize Then                        'not the last item, so something other than additional charges
-                debug.Text &= "lost focus" & "trying: " & CType(itemNum, Short)
+                debug.Text &= "lost focus" & "trying: " & itemNum
                 ' Stores the line total as unit price times quantity. For example, "12.50" with
                 ' quantity 3 gives 37.5.
                 prices(itemNum - 1) = Single.Parse(sender.Text) * itemList(itemNum - 1).quantity
@@ -264,8 +259,8 @@ Partial Public Class Form2
             End If
             ' Items 14 to 18 mirror their unit price into baseGoldPrice slots 0 to 4.
             If itemNum > 13 And itemNum < arraySize Then             'set gold base price array
-                baseGoldPrice(itemNum - 14) = itemList(itemNum - 1).price
-                MsgBox("IN " & baseGoldPrice(itemNum - 14))
+                baseGoldPrice(itemNum - goldStartIndex) = itemList(itemNum - 1).price
+                MsgBox("IN " & baseGoldPrice(itemNum - goldStartIndex))
             End If
             updateTotal()
         End If
@@ -313,7 +308,7 @@ Partial Public Class Form2
 
     Private Sub discount_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles discount09.Validating, discount10.Validating, discount11.Validating, discount12.Validating, discount13.Validating, discount14.Validating, discount15.Validating, discount16.Validating, discount17.Validating, discount18.Validating, discount08.Validating, discount07.Validating, discount06.Validating, discount05.Validating, discount04.Validating, discount03.Validating, discount02.Validating, discount01.Validating
         'input validation code: checks for nonnumbers and more than one decimal in floats
-        Dim chars() As Char = CType(sender.Text.ToCharArray(), System.Char())
+        Dim chars() As Char = sender.Text.ToCharArray()
         Dim decimalCheck As Boolean = False
         Dim i As Integer        'variable to count how many characters are in the string
         Dim itemNum As Short = 0
@@ -343,7 +338,7 @@ Partial Public Class Form2
             Next
             debug.Text &= "lost focus"
             itemNum = stripLastTwoDigits(sender.Name)  'takes index in array from the control name
-            debug.Text = "trying (for discount): " & CType(itemNum, Short)
+            debug.Text = "trying (for discount): " & itemNum
             ' The discount is one amount per line, subtracted once in updateTotal.
             itemList(itemNum - 1).discount = Single.Parse(sender.Text)
             updateTotal()

@@ -164,7 +164,7 @@ Partial Public Class Form2 : Inherits System.Windows.Forms.Form
     ''' A VB array bound is the highest index, so this holds six values (0 to 5), one more than
     ''' goldSize.
     ''' </summary>
-    Private baseGoldPrice(5) As Single
+    Private baseGoldPrice(goldSize) As Single
 
     ''' <summary>
     ''' Yes/No are Access boolean literals. Normal items are those flagged neither special nor gold.
@@ -190,11 +190,11 @@ Partial Public Class Form2 : Inherits System.Windows.Forms.Form
     ''' Shared and bounded by 19, so the array has 20 slots (0 to 19). It is shared by every Form2
     ''' instance, so two open order forms would write into the same prices.
     ''' </summary>
-    Public Shared prices(19) As Single
+    Public Shared prices(arraySize) As Single
     ''' <summary>
     ''' Indexed the same way as prices (0 to 19) and shared across instances in the same way.
     ''' </summary>
-    Public Shared itemList(19) As structs.itemData
+    Public Shared itemList(arraySize) As structs.itemData
 #End Region
 
 #Region "Structures"

@@ -35,7 +35,7 @@ Public Class Form3
     ''' <summary>
     ''' Holds 20 indexes (0 to 19), so at most 20 item rows can be listed.
     ''' </summary>
-    Private existIndexList(19) As Object
+    Private existIndexList(Form2.arraySize) As Object
     Private fontItems As New Font("Times New Roman", 13, FontStyle.Regular)
     Private fontAddtl As New Font("Arial", 12, FontStyle.Bold)
     Private fontTopSmall As New Drawing.Font("Times New Roman", 12, FontStyle.Bold)
@@ -134,7 +134,6 @@ Public Class Form3
         Dim doctor() As String    'declare doctor name array variable
 
         Dim sngLineTotal As Single = 0
-        Dim totalAmount As Single = 0
         Dim lineTotal As String
 
         Dim i As Integer = 0

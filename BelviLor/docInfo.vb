@@ -112,12 +112,12 @@ Partial Public Class docInfo
             DOCToAdd.ponumber = 0
         End If
         DOCToAdd.total = 0
-        DOCToAdd.address1 = CStr(txtAddress1.Text)
-        DOCToAdd.address2 = CStr(txtAddress2.Text)
-        DOCToAdd.city = CStr(txtCity.Text)
-        DOCToAdd.state = CStr(txtState.Text)
-        DOCToAdd.zip = CStr(txtZip.Text)
-        DOCToAdd.phone = CStr(txtPhone.Text)
+        DOCToAdd.address1 = txtAddress1.Text
+        DOCToAdd.address2 = txtAddress2.Text
+        DOCToAdd.city = txtCity.Text
+        DOCToAdd.state = txtState.Text
+        DOCToAdd.zip = txtZip.Text
+        DOCToAdd.phone = txtPhone.Text
 
         'True if the doctor saved properly
         Dim saved As Boolean
@@ -166,7 +166,7 @@ Partial Public Class docInfo
 
     'Switches DocInfo between Update and Add modes
     Private Sub btnMode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMode.Click
-        Dim con As Control.ControlCollection = CType(Me.Controls, Control.ControlCollection)
+        Dim con As Control.ControlCollection = Me.Controls
         Dim i As Integer
         If Not currMode Then
             'Change from update to add mode
@@ -266,7 +266,7 @@ Partial Public Class docInfo
                     txtFirst.Text = ""
                 Else
                     firstLast = cboDoctors.Text.Split(","c)
-                    txtLast.Text = CStr(firstLast(0))
+                    txtLast.Text = firstLast(0)
                     txtFirst.Text = firstLast(1)
                     txtCompany.Text = ""
                 End If
