@@ -173,7 +173,7 @@ Public Class InvoiceTests
     Public Sub PreviewBringsTheViewToTheFrontUntilOK()
         Dim inside As New Drawing.Point(items.Left + 20, items.Top + 20)
         Dim duringPreview As Boolean() = Nothing
-        WhileMessageShows = Sub() duringPreview = {items.Visible, WhiteOnScreen(inside)}
+        WhileMessageShows = Sub() duringPreview = {items.Visible, ScreenTurns(inside, True)}
 
         items.btnPreview.PerformClick()
         Pump()
@@ -188,7 +188,7 @@ Public Class InvoiceTests
         Dim inside As New Drawing.Point(items.Left + 20, items.Top + 20)
         view.BringToFront()
         Pump()
-        Assert.True(WhiteOnScreen(inside))
+        Assert.True(ScreenTurns(inside, True))
         Answer = "Yes"
 
         Dim msg As New Message
@@ -197,7 +197,7 @@ Public Class InvoiceTests
 
         Assert.Equal("Go back to control form?", Messages.Single())
         Assert.False(view.IsDisposed)
-        Assert.False(WhiteOnScreen(inside))
+        Assert.True(ScreenTurns(inside, False))
     End Sub
 
     <Fact>

@@ -74,12 +74,20 @@ Public MustInherit Class ProgramTest
 
     Private Const NonPublic As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
-    ''' <summary>Whether the screen is white at a point: the invoice view is, the other windows are not.</summary>
-    Protected Shared Function WhiteOnScreen(ByVal point As Drawing.Point) As Boolean
-        Using shot As New Drawing.Bitmap(1, 1), g As Drawing.Graphics = Drawing.Graphics.FromImage(shot)
-            g.CopyFromScreen(point, Drawing.Point.Empty, shot.Size)
-            Return shot.GetPixel(0, 0).ToArgb() = Drawing.Color.White.ToArgb()
-        End Using
+    ''' <summary>
+    ''' Whether the screen turns white (or not white) at a point within two seconds, as windows are
+    ''' raised and drawn: the invoice view is white, the other windows are not.
+    ''' </summary>
+    Protected Shared Function ScreenTurns(ByVal point As Drawing.Point, ByVal white As Boolean) As Boolean
+        For i As Integer = 1 To 100
+            Application.DoEvents()
+            Using shot As New Drawing.Bitmap(1, 1), g As Drawing.Graphics = Drawing.Graphics.FromImage(shot)
+                g.CopyFromScreen(point, Drawing.Point.Empty, shot.Size)
+                If (shot.GetPixel(0, 0).ToArgb() = Drawing.Color.White.ToArgb()) = white Then Return True
+            End Using
+            Threading.Thread.Sleep(20)
+        Next
+        Return False
     End Function
 
     ''' <summary>Creates mcdata.mdb as the program's first start does, then runs the given SQL on it.</summary>
