@@ -346,7 +346,7 @@ Module Database
     ''' </summary>
     ''' <returns>true if initialization successful, false if not</returns>
     Public Function initializeNewDatabase() As Boolean
-        Dim bool As Boolean = True
+        Dim initialized As Boolean = True
         Try
 
             oOleDbConnection = New OleDbConnection(sConnString)
@@ -370,13 +370,13 @@ Module Database
 
         Catch ex As Exception
             Console.WriteLine(vbCrLf + "Inside table/column creation" + vbCrLf & ex.ToString)
-            bool = False
+            initialized = False
         Finally
             If oOleDbConnection.State = ConnectionState.Open Then _
             oOleDbConnection.Close()
 
         End Try
-        Return bool
+        Return initialized
     End Function
 
     Public Function CreateAccessDatabase(ByVal DatabaseFullPath As String) As Boolean

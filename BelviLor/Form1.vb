@@ -249,8 +249,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim Form = New docInfo
-        Form.ShowDialog(Me)
+        Dim doctorDialog = New docInfo
+        doctorDialog.ShowDialog(Me)
         ' Reloads after the dialog closes so edited doctors appear; this also resets the date,
         ' invoice number and P.O. box and adds another blank row.
         Form1_Load(Nothing, Nothing)
